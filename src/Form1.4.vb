@@ -332,7 +332,7 @@ Partial Public Class Form1
         Dim dgAddedRow As Integer
         For dgAddedRow = 1 To 8
             ' The grid always starts with eight rows, numbered 1 to 8.
-            DataGridView1.Rows.Add(dgAddedRow, "", 0, 0, 0)
+            DataGridView1.Rows.Add(dgAddedRow, "", 0, 0)
         Next dgAddedRow
 
         setUnsaved(False)
