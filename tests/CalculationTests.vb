@@ -42,16 +42,6 @@ Public Class CalculationTests
         End Using
     End Sub
 
-    ''' <summary>Flow pressure 28 and CCFM 160 (20 a location), with area .942.</summary>
-    Private Function FormAtCCFM160() As PDValve.Form1
-        Dim form As PDValve.Form1 = NewForm()
-        form.txtValveDia.Text = "1.5"
-        form.txtLift.Text = "0.4"
-        form.txtRange.Text = "200"
-        form.txtPortPercent.Text = "80"
-        Return form
-    End Function
-
     <Fact>
     Public Sub ReadingsGiveFlowVelocityAndAverages()
         Using form As PDValve.Form1 = FormAtCCFM160()

@@ -23,6 +23,16 @@ Module FormDriver
         Return form
     End Function
 
+    ''' <summary>A new form at flow pressure 28 and CCFM 160 (20 a location), with area .942.</summary>
+    Function FormAtCCFM160() As PDValve.Form1
+        Dim form As PDValve.Form1 = NewForm()
+        form.txtValveDia.Text = "1.5"
+        form.txtLift.Text = "0.4"
+        form.txtRange.Text = "200"
+        form.txtPortPercent.Text = "80"
+        Return form
+    End Function
+
     Function DataFile(ByVal name As String) As String
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "PDVData", name)
     End Function

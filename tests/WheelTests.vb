@@ -17,11 +17,7 @@ Public Class WheelTests
 
     <Fact>
     Public Sub TheWheelColoursTheSlicesByRank()
-        Using form As PDValve.Form1 = NewForm()
-            form.txtValveDia.Text = "1.5"
-            form.txtLift.Text = "0.4"
-            form.txtRange.Text = "200"
-            form.txtPortPercent.Text = "80"
+        Using form As PDValve.Form1 = FormAtCCFM160()
             ' 40, 20 and 19.82 CFM, then 10: the two within 0.25 share orange, so 10 skips to lime.
             form.txtPressure1.Text = "7"
             form.txtPressure2.Text = "28"
