@@ -18,7 +18,7 @@ Public Class StartTests
                 Assert.Equal("unlicensed", File.ReadAllText(licence).Trim())
                 Assert.False(program.HasExited)
             Finally
-                program.Kill()
+                If Not program.HasExited Then program.Kill()
             End Try
         End Using
     End Sub
