@@ -109,12 +109,11 @@ Partial Public Class Form1
                 End If
             Next arLoop
 
-            lastLower = locationCFM(highestLoc)
-
             If highestLoc = -1 Then
                 ' if highest put is -1 then we should be done so jump out
                 assignedLoc = 8
             Else
+                lastLower = locationCFM(highestLoc)
                 ' assign this location a colour!
                 colLoc(highestLoc) = colNum
 
@@ -469,7 +468,7 @@ Partial Public Class Form1
         valveLift = Val(txtLift.Text)
 
         ' this formula calculates maximum area of a valve curtain (assuming completely flat and completely open)
-        valveArea = ((valveDia * 3.1415926535898) / 2) * valveLift
+        valveArea = (valveDia * 3.1415926535898) * valveLift
 
         ' this rounds to 3dp (so 48.54433333573333 would be shortened to 48.544)
         valveArea = Int((valveArea + 0.0005) * 1000) / 1000

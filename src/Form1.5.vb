@@ -286,6 +286,7 @@ Partial Public Class Form1
                 ' check version number of this file
                 If inReader.ReadLine() <> "V2.01" Then
                     MsgBox("This file was not saved by this version of the program, and can not be read")
+                    inReader.Close()
                 Else
                     Me.Cursor = Cursors.WaitCursor
                     ' Each field assignment below fires its TextChanged handler, which
@@ -341,7 +342,7 @@ Partial Public Class Form1
                     txtNotes.Text = ""                                ' (notes are read in below)
 
                     Dim inputString As String = ""
-                    Do While Not (inputString = "PDV-END-NOTES")
+                    Do While Not (inputString = "PDV-END-NOTES" Or inReader.EndOfStream)
                         inputString = inReader.ReadLine
                         If inputString <> "PDV-END-NOTES" Then
                             If Len(txtNotes.Text) > 0 Then
@@ -442,11 +443,13 @@ Partial Public Class Form1
             txtFlowPressure.Enabled = False
             txtPortPercent.Enabled = False
             txtRange.Enabled = False
+            txtCorrection.Enabled = False
             txtCCFM.Enabled = True
         Else
             txtFlowPressure.Enabled = True
             txtPortPercent.Enabled = True
             txtRange.Enabled = True
+            txtCorrection.Enabled = True
             txtCCFM.Enabled = False
 
             calculateCCFM()

@@ -5,7 +5,7 @@ Public Class CalculationTests
         Using form As PDValve.Form1 = NewForm()
             form.txtValveDia.Text = "1.5"
             form.txtLift.Text = "0.4"
-            Assert.Equal(0.942, Val(form.txtValveArea.Text))
+            Assert.Equal(1.885, Val(form.txtValveArea.Text))
             Assert.True(form.unsavedChanges)
         End Using
     End Sub
@@ -28,7 +28,7 @@ Public Class CalculationTests
             form.txtPortPercent.Text = "80"
             form.txtPressure1.Text = "7"
             form.chkManualCCFM.Checked = True
-            Assert.False(form.txtFlowPressure.Enabled Or form.txtPortPercent.Enabled Or form.txtRange.Enabled)
+            Assert.False(form.txtFlowPressure.Enabled Or form.txtPortPercent.Enabled Or form.txtRange.Enabled Or form.txtCorrection.Enabled)
             Assert.True(form.txtCCFM.Enabled)
 
             form.txtCCFM.Text = "240"
@@ -36,7 +36,7 @@ Public Class CalculationTests
             Assert.Equal(60.0, Val(form.txtCFM1.Text))
 
             form.chkManualCCFM.Checked = False
-            Assert.True(form.txtRange.Enabled And Not form.txtCCFM.Enabled)
+            Assert.True(form.txtRange.Enabled And form.txtCorrection.Enabled And Not form.txtCCFM.Enabled)
             Assert.Equal(160.0, Val(form.txtCCFM.Text))
             Assert.Equal(40.0, Val(form.txtCFM1.Text))
         End Using
@@ -51,13 +51,13 @@ Public Class CalculationTests
             Next
             form.txtPressure8.Text = "28"
             Assert.Equal(40.0, Val(form.txtCFM1.Text))
-            Assert.Equal(101.91, Val(form.txtVelocity1.Text))
+            Assert.Equal(50.93, Val(form.txtVelocity1.Text))
             Assert.Equal(20.0, Val(form.txtCFM8.Text))
             Assert.Equal(9.63, Val(form.txtPressureAvg.Text))
             Assert.Equal(37.5, Val(form.txtCFMAvg.Text))
             Assert.Equal(37.5, Val(form.txtValidAvgCFM.Text))
             Assert.Equal(-17.5, Val(form.txtValidDiff.Text))
-            Assert.Equal(95.54, Val(form.txtVelocityAvg.Text))
+            Assert.Equal(47.75, Val(form.txtVelocityAvg.Text))
         End Using
     End Sub
 
@@ -68,7 +68,7 @@ Public Class CalculationTests
             form.txtPressure1.Text = "0"
             Assert.Equal(40.0, Val(form.txtCFM1.Text))
             form.txtPressure1.Text = ""
-            Assert.Equal(101.91, Val(form.txtVelocity1.Text))
+            Assert.Equal(50.93, Val(form.txtVelocity1.Text))
         End Using
     End Sub
 

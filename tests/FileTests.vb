@@ -123,13 +123,20 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub AFileOfAnotherVersionLoadsNothing()
+    Public Sub AFileOfAnotherVersionLoadsNothingAndOneCutShortLoadsWhatItHas()
         Using form As PDValve.Form1 = NewForm()
             File.WriteAllLines(DataFile("old.pd2"), {"V1.00", "Single Intake", "3"})
             form.populateAllFiles()
             Dim shown As List(Of String) = Answering(Sub() form.ListBox1.SelectedIndex = 0, "OK")
             Assert.Equal({"This file was not saved by this version of the program, and can not be read"}, shown)
             Assert.Equal("", form.txtPortNo.Text)
+
+            ' The notes end with the file when the end marker is missing.
+            File.WriteAllLines(DataFile("cut.pd2"), {"V2.01", "Single Intake", "3"}.Concat(Enumerable.Repeat("", 10)).Concat({"False"}).Concat(Enumerable.Repeat("", 9)).Concat({"cut"}))
+            form.populateAllFiles()
+            form.ListBox1.SelectedIndex = 0
+            Assert.Equal("3", form.txtPortNo.Text)
+            Assert.Equal("cut", form.txtNotes.Text)
         End Using
     End Sub
 

@@ -23,7 +23,7 @@ Module FormDriver
         Return form
     End Function
 
-    ''' <summary>A new form at flow pressure 28 and CCFM 160 (20 a location), with area .942.</summary>
+    ''' <summary>A new form at flow pressure 28 and CCFM 160 (20 a location), with area 1.885.</summary>
     Function FormAtCCFM160() As PDValve.Form1
         Dim form As PDValve.Form1 = NewForm()
         form.txtValveDia.Text = "1.5"

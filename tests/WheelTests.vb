@@ -18,12 +18,12 @@ Public Class WheelTests
     <Fact>
     Public Sub TheWheelColoursTheSlicesByRank()
         Using form As PDValve.Form1 = FormAtCCFM160()
-            ' 40, 20 and 19.82 CFM, then 10: the two within 0.25 share orange, so 10 skips to lime.
+            ' 40, 20 and 19.77 CFM, then 10: the two within 0.25 share orange, so 10 skips to lime.
             form.txtPressure1.Text = "7"
             form.txtPressure2.Text = "28"
-            form.txtPressure3.Text = "28.5"
+            form.txtPressure3.Text = "28.65"
             form.txtPressure4.Text = "112"
-            Assert.Equal(19.82, Val(form.txtCFM3.Text))
+            Assert.Equal(19.77, Val(form.txtCFM3.Text))
 
             Using wheel As Bitmap = Paint(form)
                 Assert.Equal(Color.Red.ToArgb(), SliceColour(wheel, 1).ToArgb())
@@ -31,11 +31,19 @@ Public Class WheelTests
                 Assert.Equal(Color.Lime.ToArgb(), SliceColour(wheel, 4).ToArgb())
             End Using
 
-            ' The velocities of 20 and 19.82 CFM lie more than 0.25 apart, so they part.
+            ' The velocities of 20 and 19.77 CFM lie more than 0.25 apart, so they part.
             form.tabCFMVel.SelectedIndex = 1
             Using wheel As Bitmap = Paint(form)
                 Assert.Equal(Color.Orange.ToArgb(), SliceColour(wheel, 2).ToArgb())
                 Assert.Equal(Color.Yellow.ToArgb(), SliceColour(wheel, 3).ToArgb())
+            End Using
+
+            ' At CCFM -10 the four readings give negative flows, which stay unranked and white.
+            form.txtCorrection.Text = "-170"
+            form.tabCFMVel.SelectedIndex = 0
+            Using wheel As Bitmap = Paint(form)
+                Assert.Equal(Color.White.ToArgb(), SliceColour(wheel, 1).ToArgb())
+                Assert.Equal(Color.Red.ToArgb(), SliceColour(wheel, 5).ToArgb())
             End Using
         End Using
     End Sub
