@@ -468,10 +468,10 @@ Partial Public Class Form1
         valveLift = Val(txtLift.Text)
 
         ' this formula calculates maximum area of a valve curtain (assuming completely flat and completely open)
-        valveArea = (valveDia * 3.1415926535898) * valveLift
+        valveArea = (valveDia * Math.PI) * valveLift
 
         ' this rounds to 3dp (so 48.54433333573333 would be shortened to 48.544)
-        valveArea = Int((valveArea + 0.0005) * 1000) / 1000
+        valveArea = round3Digits(valveArea)
 
         ' Str puts a leading space before positive numbers.
         txtValveArea.Text = Str(valveArea)
