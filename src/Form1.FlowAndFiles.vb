@@ -265,7 +265,6 @@ Partial Public Class Form1
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim filename As String
         Dim file As String
-        Dim openOnlySingle As Boolean = False
 
         If ListBox1.SelectedIndex <> -1 Then
             filename = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\PDVData\" + ListBox1.Items(ListBox1.SelectedIndex) + ".pd2"
@@ -521,9 +520,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clear.Click
-        Dim options As Boolean = False
-
-
         'set unsaved changes appropriate
         ' put a check in to verify if the user wants to save the unsaved changes before clearing
         If unsavedChanges = True Then

@@ -22,17 +22,14 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Hashes the UTF-16 bytes of the text and returns upper-case hex pairs joined by hyphens. The
-    ''' Base64 round trip gives back the same bytes.
+    ''' Hashes the UTF-16 bytes of the text and returns upper-case hex pairs joined by hyphens.
     ''' </summary>
     Public Function md5sum(ByVal SourceText As String) As String
         Dim ByteSourceText As Byte() = Encoding.Unicode.GetBytes(SourceText)
         Dim md5Provider As MD5CryptoServiceProvider = New MD5CryptoServiceProvider()
         Dim ByteHash As Byte() = md5Provider.ComputeHash(ByteSourceText)
-        Dim strHashed As String = Convert.ToBase64String(ByteHash)
-        Dim bytes_ As Byte() = Convert.FromBase64String(strHashed)
 
-        Return BitConverter.ToString(bytes_)
+        Return BitConverter.ToString(ByteHash)
     End Function
 
     ''' <summary>
