@@ -25,53 +25,53 @@ Partial Public Class Form1
         ' The array has nine slots because VB bounds are inclusive, but only slots 0 to 7 are
         ' used, one for each location. The CFM tab (index 0) fills it with airflow, and any other
         ' tab fills it with velocity.
-        Dim locationCFM(8) As Double
+        Dim locationValue(8) As Double
 
         If dataset = 1 Then
             ' populate with left or do
             If tabCFMVel.SelectedIndex = 0 Then
                 ' Val reads the leading number in the box and gives 0 for blank or non-numeric
                 ' text, so an empty location ranks as 0.
-                locationCFM(0) = Val(txtCFM1.Text)
-                locationCFM(1) = Val(txtCFM2.Text)
-                locationCFM(2) = Val(txtCFM3.Text)
-                locationCFM(3) = Val(txtCFM4.Text)
-                locationCFM(4) = Val(txtCFM5.Text)
-                locationCFM(5) = Val(txtCFM6.Text)
-                locationCFM(6) = Val(txtCFM7.Text)
-                locationCFM(7) = Val(txtCFM8.Text)
+                locationValue(0) = Val(txtCFM1.Text)
+                locationValue(1) = Val(txtCFM2.Text)
+                locationValue(2) = Val(txtCFM3.Text)
+                locationValue(3) = Val(txtCFM4.Text)
+                locationValue(4) = Val(txtCFM5.Text)
+                locationValue(5) = Val(txtCFM6.Text)
+                locationValue(6) = Val(txtCFM7.Text)
+                locationValue(7) = Val(txtCFM8.Text)
             Else
                 ' durrrr just put velocity in also
-                locationCFM(0) = Val(txtVelocity1.Text)
-                locationCFM(1) = Val(txtVelocity2.Text)
-                locationCFM(2) = Val(txtVelocity3.Text)
-                locationCFM(3) = Val(txtVelocity4.Text)
-                locationCFM(4) = Val(txtVelocity5.Text)
-                locationCFM(5) = Val(txtVelocity6.Text)
-                locationCFM(6) = Val(txtVelocity7.Text)
-                locationCFM(7) = Val(txtVelocity8.Text)
+                locationValue(0) = Val(txtVelocity1.Text)
+                locationValue(1) = Val(txtVelocity2.Text)
+                locationValue(2) = Val(txtVelocity3.Text)
+                locationValue(3) = Val(txtVelocity4.Text)
+                locationValue(4) = Val(txtVelocity5.Text)
+                locationValue(5) = Val(txtVelocity6.Text)
+                locationValue(6) = Val(txtVelocity7.Text)
+                locationValue(7) = Val(txtVelocity8.Text)
             End If
         Else
             ' populate with right chart
             If tabCFMVel.SelectedIndex = 0 Then
-                locationCFM(0) = Val(txtCFMR1.Text)
-                locationCFM(1) = Val(txtCFMR2.Text)
-                locationCFM(2) = Val(txtCFMR3.Text)
-                locationCFM(3) = Val(txtCFMR4.Text)
-                locationCFM(4) = Val(txtCFMR5.Text)
-                locationCFM(5) = Val(txtCFMR6.Text)
-                locationCFM(6) = Val(txtCFMR7.Text)
-                locationCFM(7) = Val(txtCFMR8.Text)
+                locationValue(0) = Val(txtCFMR1.Text)
+                locationValue(1) = Val(txtCFMR2.Text)
+                locationValue(2) = Val(txtCFMR3.Text)
+                locationValue(3) = Val(txtCFMR4.Text)
+                locationValue(4) = Val(txtCFMR5.Text)
+                locationValue(5) = Val(txtCFMR6.Text)
+                locationValue(6) = Val(txtCFMR7.Text)
+                locationValue(7) = Val(txtCFMR8.Text)
             Else
                 ' durrrr just put velocity in also
-                locationCFM(0) = Val(txtVelocityR1.Text)
-                locationCFM(1) = Val(txtVelocityR2.Text)
-                locationCFM(2) = Val(txtVelocityR3.Text)
-                locationCFM(3) = Val(txtVelocityR4.Text)
-                locationCFM(4) = Val(txtVelocityR5.Text)
-                locationCFM(5) = Val(txtVelocityR6.Text)
-                locationCFM(6) = Val(txtVelocityR7.Text)
-                locationCFM(7) = Val(txtVelocityR8.Text)
+                locationValue(0) = Val(txtVelocityR1.Text)
+                locationValue(1) = Val(txtVelocityR2.Text)
+                locationValue(2) = Val(txtVelocityR3.Text)
+                locationValue(3) = Val(txtVelocityR4.Text)
+                locationValue(4) = Val(txtVelocityR5.Text)
+                locationValue(5) = Val(txtVelocityR6.Text)
+                locationValue(6) = Val(txtVelocityR7.Text)
+                locationValue(7) = Val(txtVelocityR8.Text)
             End If
         End If
 
@@ -81,7 +81,7 @@ Partial Public Class Form1
         Dim colNum As Integer = 0 ' incrementally assigned as highest are found
         Dim arLoop = 0
         Dim assignedLoc = 0
-        Dim doOnce = 0
+        Dim tiedCount = 0
 
         ' first assign -1 to all of the locations
         For arLoop = 0 To 7
@@ -96,15 +96,15 @@ Partial Public Class Form1
 
         While assignedLoc < 8
 
-            doOnce = 0
+            tiedCount = 0
             ' Starting at -1 means a reading of 0 can still be chosen and ranked.
             highestVal = -1
             highestLoc = -1
 
             ' first go round collecting the highest value not yet assigned
             For arLoop = 0 To 7
-                If locationCFM(arLoop) > highestVal And locationCFM(arLoop) < lastLower Then
-                    highestVal = locationCFM(arLoop)
+                If locationValue(arLoop) > highestVal And locationValue(arLoop) < lastLower Then
+                    highestVal = locationValue(arLoop)
                     highestLoc = arLoop
                 End If
             Next arLoop
@@ -113,7 +113,7 @@ Partial Public Class Form1
                 ' if highest put is -1 then we should be done so jump out
                 assignedLoc = 8
             Else
-                lastLower = locationCFM(highestLoc)
+                lastLower = locationValue(highestLoc)
                 ' assign this location a colour!
                 colLoc(highestLoc) = colNum
 
@@ -123,13 +123,13 @@ Partial Public Class Form1
                     If colLoc(arLoop) = -1 Then
                         ' Readings up to 0.25 below the group's highest share its colour. With
                         ' 10.0, 9.8 and 9.0, the first two both get colour 0.
-                        If locationCFM(arLoop) <= highestVal AndAlso locationCFM(arLoop) >= (highestVal - 0.25) Then
+                        If locationValue(arLoop) <= highestVal AndAlso locationValue(arLoop) >= (highestVal - 0.25) Then
                             colLoc(arLoop) = colNum
                             assignedLoc = assignedLoc + 1
-                            doOnce = doOnce + 1
+                            tiedCount = tiedCount + 1
                             ' alter the value if there is an item lower (for next iteration)
-                            If locationCFM(arLoop) < lastLower Then
-                                lastLower = locationCFM(arLoop)
+                            If locationValue(arLoop) < lastLower Then
+                                lastLower = locationValue(arLoop)
                             End If
                         End If
                     End If
@@ -138,7 +138,7 @@ Partial Public Class Form1
                 ' Colours are skipped once for each tied member, so the colour number equals how
                 ' many locations rank higher. With 10.0, 9.8 and 9.0, the 9.0 reading gets colour
                 ' 2 (yellow). Eight locations can never go past 7 (gray).
-                colNum = colNum + 1 + doOnce
+                colNum = colNum + 1 + tiedCount
 
             End If
 
@@ -183,10 +183,10 @@ Partial Public Class Form1
 
             ' The angle is measured clockwise from the top (sine for x, cosine subtracted for y),
             ' which matches the slice order above.
-            angcalc = (CDbl((0 + (45 * (plotLoop)))) * (Math.PI / 180))
+            angcalc = 45 * plotLoop * (Math.PI / 180)
 
-            leftlc = (170) + (Math.Sin(angcalc) * 150)
-            toplc = (200) - (Math.Cos(angcalc) * 150)
+            leftlc = 170 + Math.Sin(angcalc) * 150
+            toplc = 200 - Math.Cos(angcalc) * 150
 
             textbrush = Brushes.White
             ' Orange, yellow and lime are light colours, so their values are drawn in black.
@@ -195,8 +195,8 @@ Partial Public Class Form1
             End If
 
             ' Zero readings still get a colour but are not labelled.
-            If locationCFM(plotLoop) > 0 Then
-                e.Graphics.DrawString(Str(locationCFM(plotLoop)), SystemFonts.CaptionFont, textbrush, CInt(leftlc / scale), CInt(toplc / scale))
+            If locationValue(plotLoop) > 0 Then
+                e.Graphics.DrawString(Str(locationValue(plotLoop)), SystemFonts.CaptionFont, textbrush, CInt(leftlc / scale), CInt(toplc / scale))
             End If
 
         Next plotLoop
@@ -205,10 +205,10 @@ Partial Public Class Form1
 
             ' The location numbers sit just inside the grey disc, at radius 90, turned 2 degrees
             ' off each slice's centre.
-            angcalc = (CDbl((2 + (45 * (plotLoop)))) * (Math.PI / 180))
+            angcalc = (2 + 45 * plotLoop) * (Math.PI / 180)
 
-            leftlc = (200) + (Math.Sin(angcalc) * 90)
-            toplc = (200) - (Math.Cos(angcalc) * 90)
+            leftlc = 200 + Math.Sin(angcalc) * 90
+            toplc = 200 - Math.Cos(angcalc) * 90
 
             ' On the half-size wheel the radius and offset are changed before dividing by scale,
             ' so the numbers still fit inside the smaller disc.
