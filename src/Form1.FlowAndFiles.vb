@@ -499,7 +499,7 @@ Partial Public Class Form1
         setUnsaved(True)
     End Sub
 
-    Private Sub Label30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblValidL.Click
+    Private Sub lblValidL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblValidL.Click
 
     End Sub
 
